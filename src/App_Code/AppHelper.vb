@@ -1,0 +1,38 @@
+Imports System.Collections.Specialized
+
+Namespace Global
+
+    ''' <summary>
+    ''' The console data that a report is opened with: the Management Server's address, the user
+    ''' name and password, the console's id and the report period. The console passes them in the
+    ''' query; they are kept in Application(cid), with Session("Console") = cid, so postbacks and
+    ''' later pages of the session find them (Global.asax removes them when the session ends).
+    ''' </summary>
+    Public Class AppHelper
+
+        Private Shared ReadOnly ConsoleKeys As String() = {"reportAddress", "un", "up", "cid", "sttime", "entime"}
+
+        Public Shared Function GetConsoleData() As NameValueCollection
+            Dim context As HttpContext = HttpContext.Current
+            Dim cid As String = context.Request.QueryString("cid")
+            If String.IsNullOrEmpty(cid) Then
+                cid = TryCast(context.Session("Console"), String)
+                If String.IsNullOrEmpty(cid) Then Return Nothing
+                Return TryCast(context.Application(cid), NameValueCollection)
+            End If
+            Dim data As New NameValueCollection()
+            For Each key As String In ConsoleKeys
+                data(key) = context.Request.QueryString(key)
+            Next
+            context.Application(cid) = data
+            context.Session("Console") = cid
+            Return data
+        End Function
+
+        Public Shared Function OutputReport(ByVal message As String) As String
+            Return "<html><head><title>Report</title></head><body><p>" & HttpUtility.HtmlEncode(message) & "</p></body></html>"
+        End Function
+
+    End Class
+
+End Namespace
