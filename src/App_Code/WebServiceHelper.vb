@@ -27,6 +27,29 @@ Namespace Global
             Return data.Tables(name)
         End Function
 
+        ''' <summary>The report period, as the charts' second titles show it.</summary>
+        Public Function Period() As String
+            Return console("sttime") & " - " & console("entime")
+        End Function
+
+        ''' <summary>The Management Server's detections of one type (MBAM threats, MBAE exploits) in the report period.</summary>
+        Private Function GetDetections(ByVal type As String) As List(Of DataRow)
+            Dim startTime As DateTime = DateTime.Parse(console("sttime"), CultureInfo.InvariantCulture)
+            Dim endTime As DateTime = DateTime.Parse(console("entime"), CultureInfo.InvariantCulture)
+            Return GetTable("Detections").Rows.Cast(Of DataRow)().Where(Function(row) row("Type") = type AndAlso row("DetectionTime") >= startTime AndAlso row("DetectionTime") <= endTime).ToList()
+        End Function
+
+        ''' <summary>A Name/Number table: how many of the names there are of each, in the order of the names.</summary>
+        Private Shared Function CountByName(ByVal names As IEnumerable(Of String)) As DataTable
+            Dim table As New DataTable()
+            table.Columns.Add("Name", GetType(String))
+            table.Columns.Add("Number", GetType(Integer))
+            For Each name In names.GroupBy(Function(n) n).OrderBy(Function(n) n.Key, StringComparer.Ordinal)
+                table.Rows.Add(name.Key, name.Count())
+            Next
+            Return table
+        End Function
+
         Public Function GetServerSystemStatus() As DataTable
             Return GetTable("Server")
         End Function
