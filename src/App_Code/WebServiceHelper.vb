@@ -54,6 +54,16 @@ Namespace Global
             Return GetTable("Server")
         End Function
 
+        ''' <summary>
+        ''' Clients by the database version of one protection module (MBAM, MBAE). Only the clients that run
+        ''' the module count; "" and "0" (no database) are counted together, as "".
+        ''' </summary>
+        Public Function GetClientsByDatabaseVersion(ByVal type As String) As DataTable
+            Dim column As String = If(type = "MBAM", "DatabaseVersion", "MBAEDatabaseVersion")
+            Dim clients = GetTable("Clients").Rows.Cast(Of DataRow)().Where(Function(row) row(type & "Status").ToString() <> "")
+            Return CountByName(clients.Select(Function(row) If(row(column).ToString() = "0", "", row(column).ToString())))
+        End Function
+
     End Class
 
 End Namespace
