@@ -54,6 +54,34 @@ Namespace Global
             Return GetTable("Server")
         End Function
 
+        ''' <summary>
+        ''' The scan commands (CommandType ending in "Scan", completed or not) sent in the report period, by CommandID,
+        ''' with the Domain, MacAddress and IPAddress of the client they were sent to (empty when the client is not listed).
+        ''' </summary>
+        Public Function GetScanCommands() As DataTable
+            Dim startTime As DateTime = DateTime.Parse(console("sttime"), CultureInfo.InvariantCulture)
+            Dim endTime As DateTime = DateTime.Parse(console("entime"), CultureInfo.InvariantCulture)
+            Dim clients As List(Of DataRow) = GetTable("Clients").Rows.Cast(Of DataRow)().ToList()
+            Dim table As New DataTable()
+            For Each column As String In {"CommandID", "HostName", "Domain", "MacAddress", "IPAddress", "CommandType"}
+                table.Columns.Add(column)
+            Next
+            For Each command As DataRow In GetTable("Commands").Rows.Cast(Of DataRow)().Where(Function(row) CStr(row("CommandType")).EndsWith("Scan") AndAlso row("Time") >= startTime AndAlso row("Time") <= endTime).OrderBy(Function(row) row("CommandID"))
+                Dim client As DataRow = clients.FirstOrDefault(Function(row) row("HostName") = command("HostName"))
+                If client Is Nothing Then
+                    table.Rows.Add(command("CommandID"), command("HostName"), "", "", "", command("CommandType"))
+                Else
+                    table.Rows.Add(command("CommandID"), command("HostName"), client("Domain"), client("MacAddress"), client("IPAddress"), command("CommandType"))
+                End If
+            Next
+            Return table
+        End Function
+
+        ''' <summary>How many of the commands there are of each CommandType (Name/Number).</summary>
+        Public Function GetCommandTypes(ByVal commands As DataTable) As DataTable
+            Return CountByName(commands.Rows.Cast(Of DataRow)().Select(Function(row) CStr(row("CommandType"))))
+        End Function
+
     End Class
 
 End Namespace
