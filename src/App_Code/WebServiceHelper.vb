@@ -54,6 +54,22 @@ Namespace Global
             Return GetTable("Server")
         End Function
 
+        ''' <summary>Detections of one type in the report period per week: Name (the week, see WeekOf), Number.</summary>
+        Public Function GetWeeklyDetections(ByVal type As String) As DataTable
+            Return CountByName(GetDetections(type).Select(Function(row) WeekOf(row("DetectionTime"))))
+        End Function
+
+        ''' <summary>The week, Monday to Sunday, that a time falls in: "yyyy-MM-dd - yyyy-MM-dd".</summary>
+        Private Shared Function WeekOf(ByVal time As Date) As String
+            Dim monday As Date = time.Date.AddDays(-((time.DayOfWeek + 6) Mod 7))
+            Return monday.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture) & " - " & monday.AddDays(6).ToString("yyyy-MM-dd", CultureInfo.InvariantCulture)
+        End Function
+
+        ''' <summary>Detections of one type in the report period per day: Name "yyyy-MM-dd", Number.</summary>
+        Public Function GetDailyDetections(ByVal type As String) As DataTable
+            Return CountByName(GetDetections(type).Select(Function(row) CDate(row("DetectionTime")).ToString("yyyy-MM-dd", CultureInfo.InvariantCulture)))
+        End Function
+
     End Class
 
 End Namespace
