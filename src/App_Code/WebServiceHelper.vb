@@ -54,6 +54,74 @@ Namespace Global
             Return GetTable("Server")
         End Function
 
+        ''' <summary>The end of the report period.</summary>
+        Private Function PeriodEnd() As DateTime
+            Return DateTime.Parse(console("entime"), CultureInfo.InvariantCulture)
+        End Function
+
+        ''' <summary>
+        ''' The summary in one row: the Management Server's name, the number of clients, the detections
+        ''' (threats and exploits) in the period, the clients at risk (the clients with those detections),
+        ''' the latest update of a client, and the completed commands of all ("completed / all").
+        ''' </summary>
+        Public Function GetSummary() As DataTable
+            Dim clients As DataTable = GetTable("Clients")
+            Dim commands As DataTable = GetTable("Commands")
+            Dim detections As List(Of DataRow) = GetDetections("MBAM").Concat(GetDetections("MBAE")).ToList()
+            Dim lastUpdate As String = ""
+            If clients.Rows.Count > 0 Then lastUpdate = clients.Rows.Cast(Of DataRow)().Max(Function(row) CDate(row("LastUpdate"))).ToString("yyyy-MM-dd HH:mm:ss")
+            Dim completed As Integer = commands.Rows.Cast(Of DataRow)().Count(Function(row) CBool(row("Completed")))
+            Dim table As New DataTable()
+            For Each column As String In {"Server", "Clients", "Detections", "ClientsAtRisk", "LastUpdate", "CommandsCompleted"}
+                table.Columns.Add(column, GetType(String))
+            Next
+            table.Rows.Add(GetTable("Server").Rows(0)("Name"), clients.Rows.Count, detections.Count, detections.Select(Function(row) CStr(row("HostName"))).Distinct().Count(), lastUpdate, completed & " / " & commands.Rows.Count)
+            Return table
+        End Function
+
+        ''' <summary>
+        ''' For each of the 24 hours before the period's end: the hour's start (Hour, "HH:mm"), the number
+        ''' of clients (Total) and the number of clients that checked in during that hour (Online).
+        ''' </summary>
+        Public Function GetClientsOnline() As DataTable
+            Dim endTime As DateTime = PeriodEnd()
+            Dim total As Integer = GetTable("Clients").Rows.Count
+            Dim checkIns As List(Of DataRow) = GetTable("CheckIns").Rows.Cast(Of DataRow)().ToList()
+            Dim table As New DataTable()
+            table.Columns.Add("Hour", GetType(String))
+            table.Columns.Add("Total", GetType(Integer))
+            table.Columns.Add("Online", GetType(Integer))
+            For hours As Integer = 24 To 1 Step -1
+                Dim start As DateTime = endTime.AddHours(-hours)
+                Dim online As Integer = checkIns.Where(Function(row) row("Time") >= start AndAlso row("Time") < start.AddHours(1)).Select(Function(row) CStr(row("HostName"))).Distinct().Count()
+                table.Rows.Add(start.ToString("HH:mm"), total, online)
+            Next
+            Return table
+        End Function
+
+        ''' <summary>The detections of the given types (MBAM, MBAE) in the period per day (Name "yyyy-MM-dd", Number); days without any are left out.</summary>
+        Public Function GetDetectionsPerDay(ByVal ParamArray types As String()) As DataTable
+            Return CountByName(types.SelectMany(Function(type) GetDetections(type)).Select(Function(row) CDate(row("DetectionTime")).ToString("yyyy-MM-dd")))
+        End Function
+
+        ''' <summary>The clients by the whole days from their last signature update to the period's end: "0 days", "1-3 days", "4-7 days", "More than 7 days".</summary>
+        Public Function GetSignatureAges() As DataTable
+            Dim endTime As DateTime = PeriodEnd()
+            Return CountByName(GetTable("Clients").Rows.Cast(Of DataRow)().Select(
+                Function(row)
+                    Dim days As Double = (endTime - CDate(row("LastUpdate"))).TotalDays
+                    If days < 1 Then Return "0 days"
+                    If days < 4 Then Return "1-3 days"
+                    If days < 8 Then Return "4-7 days"
+                    Return "More than 7 days"
+                End Function))
+        End Function
+
+        ''' <summary>The clients by the status of one protection module (MBAM, MBAE); clients that don't run it are left out.</summary>
+        Public Function GetModuleStatus(ByVal protection As String) As DataTable
+            Return CountByName(GetTable("Clients").Rows.Cast(Of DataRow)().Select(Function(row) row(protection & "Status").ToString()).Where(Function(status) status <> ""))
+        End Function
+
     End Class
 
 End Namespace
