@@ -54,6 +54,29 @@ Namespace Global
             Return GetTable("Server")
         End Function
 
+        ''' <summary>The clients per policy: one row per policy name and version (PolicyName, PolicyVersion, ClientNumber), in that order.</summary>
+        Public Function GetClientsPerPolicy() As DataTable
+            Dim table As New DataTable()
+            table.Columns.Add("PolicyName", GetType(String))
+            table.Columns.Add("PolicyVersion", GetType(String))
+            table.Columns.Add("ClientNumber", GetType(Integer))
+            Dim policies = GetTable("Clients").Rows.Cast(Of DataRow)().GroupBy(Function(row) New With {Key .Name = row("PolicyName").ToString(), Key .Version = row("PolicyVersion").ToString()})
+            For Each policy In policies.OrderBy(Function(p) p.Key.Name, StringComparer.Ordinal).ThenBy(Function(p) p.Key.Version, StringComparer.Ordinal)
+                table.Rows.Add(policy.Key.Name, policy.Key.Version, policy.Count())
+            Next
+            Return table
+        End Function
+
+        ''' <summary>The clients by the value of one of their columns (Status, GroupPath): Name/Number.</summary>
+        Public Function GetClientsBy(ByVal column As String) As DataTable
+            Return CountByName(GetTable("Clients").Rows.Cast(Of DataRow)().Select(Function(row) row(column).ToString()))
+        End Function
+
+        ''' <summary>The clients by the status of one protection module (MBAM, MBAE): Name/Number, without the clients that don't run it ("").</summary>
+        Public Function GetClientsByModuleStatus(ByVal moduleName As String) As DataTable
+            Return CountByName(GetTable("Clients").Rows.Cast(Of DataRow)().Select(Function(row) row(moduleName & "Status").ToString()).Where(Function(status) status <> ""))
+        End Function
+
     End Class
 
 End Namespace
