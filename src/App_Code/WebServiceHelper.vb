@@ -103,9 +103,9 @@ Namespace Global
             Return monday.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture) & " - " & monday.AddDays(6).ToString("yyyy-MM-dd", CultureInfo.InvariantCulture)
         End Function
 
-        ''' <summary>Detections of one type in the report period per day: Name "yyyy-MM-dd", Number.</summary>
-        Public Function GetDailyDetections(ByVal type As String) As DataTable
-            Return CountByName(GetDetections(type).Select(Function(row) CDate(row("DetectionTime")).ToString("yyyy-MM-dd", CultureInfo.InvariantCulture)))
+        ''' <summary>Detections of the given types (MBAM, MBAE) in the report period per day: Name "yyyy-MM-dd", Number.</summary>
+        Public Function GetDailyDetections(ByVal ParamArray types As String()) As DataTable
+            Return CountByName(types.SelectMany(Function(type) GetDetections(type)).Select(Function(row) CDate(row("DetectionTime")).ToString("yyyy-MM-dd", CultureInfo.InvariantCulture)))
         End Function
 
         ''' <summary>The end of the report period.</summary>
@@ -153,10 +153,6 @@ Namespace Global
             Return table
         End Function
 
-        ''' <summary>The detections of the given types (MBAM, MBAE) in the period per day (Name "yyyy-MM-dd", Number); days without any are left out.</summary>
-        Public Function GetDetectionsPerDay(ByVal ParamArray types As String()) As DataTable
-            Return CountByName(types.SelectMany(Function(type) GetDetections(type)).Select(Function(row) CDate(row("DetectionTime")).ToString("yyyy-MM-dd")))
-        End Function
 
         ''' <summary>The clients by the whole days from their last signature update to the period's end: "0 days", "1-3 days", "4-7 days", "More than 7 days".</summary>
         Public Function GetSignatureAges() As DataTable
@@ -194,10 +190,6 @@ Namespace Global
             Return CountByName(GetTable("Clients").Rows.Cast(Of DataRow)().Select(Function(row) row(column).ToString()))
         End Function
 
-        ''' <summary>The clients by the status of one protection module (MBAM, MBAE): Name/Number, without the clients that don't run it ("").</summary>
-        Public Function GetClientsByModuleStatus(ByVal moduleName As String) As DataTable
-            Return CountByName(GetTable("Clients").Rows.Cast(Of DataRow)().Select(Function(row) row(moduleName & "Status").ToString()).Where(Function(status) status <> ""))
-        End Function
 
     End Class
 

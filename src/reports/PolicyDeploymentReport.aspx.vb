@@ -25,10 +25,10 @@ Namespace Global
                 Chart2.Series("Series1").Points.AddXY(row("PolicyName") & " " & row("PolicyVersion"), row("ClientNumber"))
             Next
             Show(helper.GetClientsBy("Status"), Chart3, DataList2)
-            Dim antiMalware As DataTable = helper.GetClientsByModuleStatus("MBAM")
+            Dim antiMalware As DataTable = helper.GetModuleStatus("MBAM")
             Show(antiMalware, Chart_PMStatus, DataList_PMStatus)
             MBAMDiv.Visible = antiMalware.Rows.Count > 0
-            Dim antiExploit As DataTable = helper.GetClientsByModuleStatus("MBAE")
+            Dim antiExploit As DataTable = helper.GetModuleStatus("MBAE")
             Show(antiExploit, Chart1, DataList1)
             MBAEDiv.Visible = antiExploit.Rows.Count > 0
             Show(helper.GetClientsBy("GroupPath"), Chart_groupclients, DataList_groupclients)

@@ -41,8 +41,8 @@ Namespace Global
                 OnlineIn24HoursChart.Series("SeriesTotal").Points.AddXY(hour("Hour"), hour("Total"))
                 OnlineIn24HoursChart.Series("SeriesOnline").Points.AddXY(hour("Hour"), hour("Online"))
             Next
-            Bind(Chart3, helper.GetDetectionsPerDay("MBAM", "MBAE"))
-            Bind(Chart4, helper.GetDetectionsPerDay("MBAE"))
+            Bind(Chart3, helper.GetDailyDetections("MBAM", "MBAE"))
+            Bind(Chart4, helper.GetDailyDetections("MBAE"))
             Bind(computersLastSignaturesChart, helper.GetSignatureAges())
             Dim antiMalware As DataTable = helper.GetModuleStatus("MBAM")
             Bind(Chart1, antiMalware)
