@@ -54,6 +54,44 @@ Namespace Global
             Return GetTable("Server")
         End Function
 
+        ''' <summary>The first ten rows of a Name/Number table (CountByName): the highest numbers first, equal numbers in the order of the names.</summary>
+        Private Shared Function TopTen(ByVal table As DataTable) As IEnumerable(Of DataRow)
+            Return table.Rows.Cast(Of DataRow)().OrderByDescending(Function(row) CInt(row("Number"))).Take(10)
+        End Function
+
+        ''' <summary>
+        ''' The top 10 of the period's detections of one type (MBAM threats, MBAE exploits) by one of their
+        ''' columns (ThreatName, HostName or UserName): how many each has, and the threat, user and client of
+        ''' its latest detection, with the client's Domain, MacAddress and IPAddress from the Clients table.
+        ''' </summary>
+        Public Function GetTopDetections(ByVal type As String, ByVal column As String) As DataTable
+            Dim detections As List(Of DataRow) = GetDetections(type)
+            Dim clients As DataTable = GetTable("Clients")
+            Dim table As New DataTable()
+            For Each name As String In {"ThreatName", "UserName", "Domain", "HostName", "MacAddress", "IPAddress"}
+                table.Columns.Add(name, GetType(String))
+            Next
+            table.Columns.Add("Number", GetType(Integer))
+            table.Columns.Add("LastDetectionTime", GetType(DateTime))
+            For Each top As DataRow In TopTen(CountByName(detections.Select(Function(d) d(column).ToString())))
+                Dim latest As DataRow = detections.Where(Function(d) d(column).ToString() = top("Name")).OrderByDescending(Function(d) CDate(d("DetectionTime"))).First()
+                Dim row As DataRow = table.Rows.Add(latest("ThreatName"), latest("UserName"), Nothing, latest("HostName"), Nothing, Nothing, top("Number"), latest("DetectionTime"))
+                Dim client As DataRow = clients.Rows.Cast(Of DataRow)().FirstOrDefault(Function(c) c("HostName").ToString() = latest("HostName").ToString())
+                If client IsNot Nothing Then row("Domain") = client("Domain") : row("MacAddress") = client("MacAddress") : row("IPAddress") = client("IPAddress")
+            Next
+            Return table
+        End Function
+
+        ''' <summary>The top 10 of the applications that the period's exploits (MBAE) were detected in, as Name/Number.</summary>
+        Public Function GetTopApplications() As DataTable
+            Dim table As DataTable = CountByName(GetDetections("MBAE").Select(Function(d) d("Application").ToString()))
+            Dim top As DataTable = table.Clone()
+            For Each row As DataRow In TopTen(table)
+                top.ImportRow(row)
+            Next
+            Return top
+        End Function
+
     End Class
 
 End Namespace
