@@ -12,19 +12,23 @@ Namespace Global
     Public Class WebServiceHelper
 
         Private ReadOnly console As NameValueCollection
+        Private ReadOnly tables As New Dictionary(Of String, DataTable)
 
         Public Sub New()
             console = AppHelper.GetConsoleData()
         End Sub
 
-        ''' <summary>One table of the Management Server, as GET /Table?un=..&amp;up=.. answers it.</summary>
+        ''' <summary>One table of the Management Server, as GET /Table?un=..&amp;up=.. answers it; asked once for each helper.</summary>
         Private Function GetTable(ByVal name As String) As DataTable
-            Dim url As String = String.Format("http://{0}/{1}?un={2}&up={3}", console("reportAddress"), name, HttpUtility.UrlEncode(console("un")), HttpUtility.UrlEncode(console("up")))
-            Dim data As New DataSet()
-            Using client As New WebClient(), stream As Stream = client.OpenRead(url)
-                data.ReadXml(stream)
-            End Using
-            Return data.Tables(name)
+            If Not tables.ContainsKey(name) Then
+                Dim url As String = String.Format("http://{0}/{1}?un={2}&up={3}", console("reportAddress"), name, HttpUtility.UrlEncode(console("un")), HttpUtility.UrlEncode(console("up")))
+                Dim data As New DataSet()
+                Using client As New WebClient(), stream As Stream = client.OpenRead(url)
+                    data.ReadXml(stream)
+                End Using
+                tables(name) = data.Tables(name)
+            End If
+            Return tables(name)
         End Function
 
         ''' <summary>The report period, as the charts' second titles show it.</summary>
