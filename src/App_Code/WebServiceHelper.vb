@@ -54,6 +54,24 @@ Namespace Global
             Return GetTable("Server")
         End Function
 
+        ''' <summary>
+        ''' The computers that met one threat (type MBAM) or exploit (MBAE) in the report period, those
+        ''' whose name contains the filter (any case): HostName, ThreatNumber (detections), LastDetectionTime,
+        ''' in the order of the names.
+        ''' </summary>
+        Public Function GetReportDetails(ByVal threatName As String, ByVal type As String, ByVal filter As String) As DataTable
+            Dim table As New DataTable()
+            table.Columns.Add("HostName", GetType(String))
+            table.Columns.Add("ThreatNumber", GetType(Integer))
+            table.Columns.Add("LastDetectionTime", GetType(String))
+            Dim detections = GetDetections(type).Where(Function(row) row("ThreatName").ToString() = threatName AndAlso row("HostName").ToString().IndexOf(filter, StringComparison.OrdinalIgnoreCase) >= 0)
+            For Each host In detections.GroupBy(Function(row) row("HostName").ToString()).OrderBy(Function(g) g.Key, StringComparer.Ordinal)
+                Dim last As DateTime = host.Max(Function(row) CDate(row("DetectionTime")))
+                table.Rows.Add(host.Key, host.Count(), last.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture))
+            Next
+            Return table
+        End Function
+
     End Class
 
 End Namespace

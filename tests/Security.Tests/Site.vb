@@ -112,13 +112,44 @@ Public Class Browser
 
     Private ReadOnly client As New HttpClient(New HttpClientHandler() With {.CookieContainer = New CookieContainer()})
     Private ReadOnly site As SiteFixture
+    Private url As String
+    Private ReadOnly fields As New Dictionary(Of String, String)
 
     Public Sub New(ByVal site As SiteFixture)
         Me.site = site
     End Sub
 
     Public Function GetPage(ByVal page As String) As String
-        Return client.GetStringAsync(site.BaseUrl & page).Result
+        url = site.BaseUrl & page
+        Return Keep(client.GetStringAsync(url).Result)
+    End Function
+
+    ''' <summary>
+    ''' An async postback to the last page, as the UpdatePanel's script sends it: the hidden fields of the
+    ''' last answer, then the values given as "name=value" (ScriptManager1=panel|control, the button's
+    ''' name or __EVENTTARGET, text boxes). It answers the delta.
+    ''' </summary>
+    Public Function PostBack(ByVal ParamArray values As String()) As String
+        Dim form As New Dictionary(Of String, String)(fields)
+        For Each value As String In values
+            Dim pair As String() = value.Split("="c, 2)
+            form(pair(0)) = pair(1)
+        Next
+        form("__ASYNCPOST") = "true"
+        Dim request As New HttpRequestMessage(HttpMethod.Post, url) With {.Content = New FormUrlEncodedContent(form)}
+        request.Headers.Add("X-MicrosoftAjax", "Delta=true")
+        Return Keep(client.SendAsync(request).Result.EnsureSuccessStatusCode().Content.ReadAsStringAsync().Result)
+    End Function
+
+    ''' <summary>Keeps the hidden fields of a page (its hidden inputs) or of a delta (its hiddenField parts too).</summary>
+    Private Function Keep(ByVal text As String) As String
+        For Each input As Match In Regex.Matches(text, "<input type=""hidden""[^>]*>")
+            fields(Regex.Match(input.Value, "name=""([^""]*)""").Groups(1).Value) = WebUtility.HtmlDecode(Regex.Match(input.Value, "value=""([^""]*)""").Groups(1).Value)
+        Next
+        For Each field As Match In Regex.Matches(text, "\|hiddenField\|([^|]*)\|([^|]*)\|")
+            fields(field.Groups(1).Value) = field.Groups(2).Value
+        Next
+        Return text
     End Function
 
 End Class
