@@ -36,11 +36,24 @@ Namespace Global
             Return console("sttime") & " - " & console("entime")
         End Function
 
+        ''' <summary>The end of the report period.</summary>
+        Private Function PeriodEnd() As DateTime
+            Return DateTime.Parse(console("entime"), CultureInfo.InvariantCulture)
+        End Function
+
+        ''' <summary>Whether a time falls in the report period, both ends included.</summary>
+        Private Function InPeriod(ByVal time As DateTime) As Boolean
+            Return time >= DateTime.Parse(console("sttime"), CultureInfo.InvariantCulture) AndAlso time <= PeriodEnd()
+        End Function
+
         ''' <summary>The Management Server's detections of one type (MBAM threats, MBAE exploits) in the report period.</summary>
         Private Function GetDetections(ByVal type As String) As List(Of DataRow)
-            Dim startTime As DateTime = DateTime.Parse(console("sttime"), CultureInfo.InvariantCulture)
-            Dim endTime As DateTime = DateTime.Parse(console("entime"), CultureInfo.InvariantCulture)
-            Return GetTable("Detections").Rows.Cast(Of DataRow)().Where(Function(row) row("Type") = type AndAlso row("DetectionTime") >= startTime AndAlso row("DetectionTime") <= endTime).ToList()
+            Return GetTable("Detections").Rows.Cast(Of DataRow)().Where(Function(row) row("Type") = type AndAlso InPeriod(row("DetectionTime"))).ToList()
+        End Function
+
+        ''' <summary>The Clients row of a host, or Nothing where the Management Server doesn't list it.</summary>
+        Private Function FindClient(ByVal hostName As String) As DataRow
+            Return GetTable("Clients").Rows.Cast(Of DataRow)().FirstOrDefault(Function(row) row("HostName").ToString() = hostName)
         End Function
 
         ''' <summary>A Name/Number table: how many of the names there are of each, in the order of the names.</summary>
@@ -73,15 +86,12 @@ Namespace Global
         ''' with the Domain, MacAddress and IPAddress of the client they were sent to (empty when the client is not listed).
         ''' </summary>
         Public Function GetScanCommands() As DataTable
-            Dim startTime As DateTime = DateTime.Parse(console("sttime"), CultureInfo.InvariantCulture)
-            Dim endTime As DateTime = DateTime.Parse(console("entime"), CultureInfo.InvariantCulture)
-            Dim clients As List(Of DataRow) = GetTable("Clients").Rows.Cast(Of DataRow)().ToList()
             Dim table As New DataTable()
             For Each column As String In {"CommandID", "HostName", "Domain", "MacAddress", "IPAddress", "CommandType"}
                 table.Columns.Add(column)
             Next
-            For Each command As DataRow In GetTable("Commands").Rows.Cast(Of DataRow)().Where(Function(row) CStr(row("CommandType")).EndsWith("Scan") AndAlso row("Time") >= startTime AndAlso row("Time") <= endTime).OrderBy(Function(row) row("CommandID"))
-                Dim client As DataRow = clients.FirstOrDefault(Function(row) row("HostName") = command("HostName"))
+            For Each command As DataRow In GetTable("Commands").Rows.Cast(Of DataRow)().Where(Function(row) CStr(row("CommandType")).EndsWith("Scan") AndAlso InPeriod(row("Time"))).OrderBy(Function(row) row("CommandID"))
+                Dim client As DataRow = FindClient(command("HostName"))
                 If client Is Nothing Then
                     table.Rows.Add(command("CommandID"), command("HostName"), "", "", "", command("CommandType"))
                 Else
@@ -110,11 +120,6 @@ Namespace Global
         ''' <summary>Detections of the given types (MBAM, MBAE) in the report period per day: Name "yyyy-MM-dd", Number.</summary>
         Public Function GetDailyDetections(ByVal ParamArray types As String()) As DataTable
             Return CountByName(types.SelectMany(Function(type) GetDetections(type)).Select(Function(row) CDate(row("DetectionTime")).ToString("yyyy-MM-dd", CultureInfo.InvariantCulture)))
-        End Function
-
-        ''' <summary>The end of the report period.</summary>
-        Private Function PeriodEnd() As DateTime
-            Return DateTime.Parse(console("entime"), CultureInfo.InvariantCulture)
         End Function
 
         ''' <summary>
@@ -206,7 +211,6 @@ Namespace Global
         ''' </summary>
         Public Function GetTopDetections(ByVal type As String, ByVal column As String) As DataTable
             Dim detections As List(Of DataRow) = GetDetections(type)
-            Dim clients As DataTable = GetTable("Clients")
             Dim table As New DataTable()
             For Each name As String In {"ThreatName", "UserName", "Domain", "HostName", "MacAddress", "IPAddress"}
                 table.Columns.Add(name, GetType(String))
@@ -216,7 +220,7 @@ Namespace Global
             For Each top As DataRow In TopTen(CountByName(detections.Select(Function(d) d(column).ToString())))
                 Dim latest As DataRow = detections.Where(Function(d) d(column).ToString() = top("Name")).OrderByDescending(Function(d) CDate(d("DetectionTime"))).First()
                 Dim row As DataRow = table.Rows.Add(latest("ThreatName"), latest("UserName"), Nothing, latest("HostName"), Nothing, Nothing, top("Number"), latest("DetectionTime"))
-                Dim client As DataRow = clients.Rows.Cast(Of DataRow)().FirstOrDefault(Function(c) c("HostName").ToString() = latest("HostName").ToString())
+                Dim client As DataRow = FindClient(latest("HostName"))
                 If client IsNot Nothing Then row("Domain") = client("Domain") : row("MacAddress") = client("MacAddress") : row("IPAddress") = client("IPAddress")
             Next
             Return table
