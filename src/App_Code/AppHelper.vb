@@ -29,6 +29,14 @@ Namespace Global
             Return data
         End Function
 
+        ''' <summary>
+        ''' A list of two columns (RepeatColumns 2) has a header table over each column; where the list has
+        ''' fewer than two rows there is no second column, so the header table with this id is hidden.
+        ''' </summary>
+        Public Shared Sub ShowSecondHeader(ByVal list As DataList, ByVal e As DataListItemEventArgs, ByVal id As String)
+            If e.Item.ItemType = ListItemType.Header Then e.Item.FindControl(id).Visible = CType(list.DataSource, DataTable).Rows.Count > 1
+        End Sub
+
         Public Shared Function OutputReport(ByVal message As String) As String
             Return "<html><head><title>Report</title></head><body><p>" & HttpUtility.HtmlEncode(message) & "</p></body></html>"
         End Function

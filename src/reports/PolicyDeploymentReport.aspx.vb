@@ -41,27 +41,22 @@ Namespace Global
             Next
         End Sub
 
-        ' Each header holds one column header table per list column (RepeatColumns 2); a list of one row (or none)
-        ' has no second column, so its second header table is hidden. The item templates bind their own labels.
+        ' The item templates bind their own labels; the handlers hide the second column's header where there is none.
         Protected Sub DataList3_ItemDataBound(ByVal sender As Object, ByVal e As DataListItemEventArgs)
-            ShowSecondHeader(sender, e, "PolicyDistribution2")
+            AppHelper.ShowSecondHeader(sender, e, "PolicyDistribution2")
         End Sub
 
         Protected Sub DataList2_ItemDataBound(ByVal sender As Object, ByVal e As DataListItemEventArgs)
-            ShowSecondHeader(sender, e, "VersusTable2")
+            AppHelper.ShowSecondHeader(sender, e, "VersusTable2")
         End Sub
 
         ' DataList_PMStatus and DataList1 (the same templates).
         Protected Sub DataList_PMStatus_ItemDataBound(ByVal sender As Object, ByVal e As DataListItemEventArgs)
-            ShowSecondHeader(sender, e, "PMStatusTable2")
+            AppHelper.ShowSecondHeader(sender, e, "PMStatusTable2")
         End Sub
 
         Protected Sub DataList_groupclients_ItemDataBound(ByVal sender As Object, ByVal e As DataListItemEventArgs)
-            ShowSecondHeader(sender, e, "GoupClientsTable2")
-        End Sub
-
-        Private Shared Sub ShowSecondHeader(ByVal list As DataList, ByVal e As DataListItemEventArgs, ByVal id As String)
-            If e.Item.ItemType = ListItemType.Header Then e.Item.FindControl(id).Visible = CType(list.DataSource, DataTable).Rows.Count > 1
+            AppHelper.ShowSecondHeader(sender, e, "GoupClientsTable2")
         End Sub
 
     End Class

@@ -40,18 +40,13 @@ Namespace Global
             Next
         End Sub
 
-        ' The header has a column header for each of the list's two columns; a list of one row (or none) has no second column.
         Protected Sub DataList1_ItemDataBound(ByVal sender As Object, ByVal e As DataListItemEventArgs)
-            If e.Item.ItemType = ListItemType.Header Then e.Item.FindControl("WeeklyThreatTable2").Visible = HasTwoColumns(sender)
+            AppHelper.ShowSecondHeader(sender, e, "WeeklyThreatTable2")
         End Sub
 
         Protected Sub DataList3_ItemDataBound(ByVal sender As Object, ByVal e As DataListItemEventArgs)
-            If e.Item.ItemType = ListItemType.Header Then e.Item.FindControl("DailyThreatTable2").Visible = HasTwoColumns(sender)
+            AppHelper.ShowSecondHeader(sender, e, "DailyThreatTable2")
         End Sub
-
-        Private Shared Function HasTwoColumns(ByVal list As DataList) As Boolean
-            Return CType(list.DataSource, DataTable).Rows.Count > 1
-        End Function
 
     End Class
 
