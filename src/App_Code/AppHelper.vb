@@ -37,6 +37,14 @@ Namespace Global
             If e.Item.ItemType = ListItemType.Header Then e.Item.FindControl(id).Visible = CType(list.DataSource, DataTable).Rows.Count > 1
         End Sub
 
+        ''' <summary>Binds a chart's Series1 to a table: one point (x, y) for each row, from the columns named.</summary>
+        Public Shared Sub BindChart(ByVal chart As Chart, ByVal table As DataTable, ByVal x As String, ByVal y As String)
+            chart.Series("Series1").XValueMember = x
+            chart.Series("Series1").YValueMembers = y
+            chart.DataSource = table
+            chart.DataBind()
+        End Sub
+
         Public Shared Function OutputReport(ByVal message As String) As String
             Return "<html><head><title>Report</title></head><body><p>" & HttpUtility.HtmlEncode(message) & "</p></body></html>"
         End Function

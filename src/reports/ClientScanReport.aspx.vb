@@ -12,9 +12,7 @@ Namespace Global
             Dim helper As New WebServiceHelper()
             Dim commands As DataTable = helper.GetScanCommands()
             TopTenThreatsGridView0.DataSource = commands : TopTenThreatsGridView0.DataBind()
-            For Each type As DataRow In helper.GetCommandTypes(commands).Rows
-                computersLastSignaturesChart.Series("Series1").Points.AddXY(type("Name"), type("Number"))
-            Next
+            AppHelper.BindChart(computersLastSignaturesChart, helper.GetCommandTypes(commands), "Name", "Number")
             computersLastSignaturesChart.Titles("Title2").Text = helper.Period()
         End Sub
 

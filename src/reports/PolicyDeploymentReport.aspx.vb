@@ -36,9 +36,7 @@ Namespace Global
 
         Private Sub Show(ByVal table As DataTable, ByVal chart As Chart, ByVal list As DataList)
             list.DataSource = table : list.DataBind()
-            For Each row As DataRow In table.Rows
-                chart.Series("Series1").Points.AddXY(row("Name"), row("Number"))
-            Next
+            AppHelper.BindChart(chart, table, "Name", "Number")
         End Sub
 
         ' The item templates bind their own labels; the handlers hide the second column's header where there is none.

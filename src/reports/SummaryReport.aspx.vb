@@ -41,12 +41,12 @@ Namespace Global
                 OnlineIn24HoursChart.Series("SeriesTotal").Points.AddXY(hour("Hour"), hour("Total"))
                 OnlineIn24HoursChart.Series("SeriesOnline").Points.AddXY(hour("Hour"), hour("Online"))
             Next
-            Bind(Chart3, helper.GetDailyDetections("MBAM", "MBAE"))
-            Bind(Chart4, helper.GetDailyDetections("MBAE"))
-            Bind(computersLastSignaturesChart, helper.GetSignatureAges())
+            AppHelper.BindChart(Chart3, helper.GetDailyDetections("MBAM", "MBAE"), "Name", "Number")
+            AppHelper.BindChart(Chart4, helper.GetDailyDetections("MBAE"), "Name", "Number")
+            AppHelper.BindChart(computersLastSignaturesChart, helper.GetSignatureAges(), "Name", "Number")
             Dim antiMalware As DataTable = helper.GetModuleStatus("MBAM")
-            Bind(Chart1, antiMalware)
-            Bind(Chart2, helper.GetModuleStatus("MBAE"))
+            AppHelper.BindChart(Chart1, antiMalware, "Name", "Number")
+            AppHelper.BindChart(Chart2, helper.GetModuleStatus("MBAE"), "Name", "Number")
             ' Beside Chart3: the signature ages (test1) where some client runs the anti-malware module (MBAM), else the exploits per day (test2).
             test1.Visible = antiMalware.Rows.Count > 0
             test2.Visible = Not test1.Visible
@@ -60,13 +60,6 @@ Namespace Global
         Public Shadows Function TestDeviceFilter(ByVal filterName As String) As Boolean
             Return False
         End Function
-
-        Private Shared Sub Bind(ByVal chart As Chart, ByVal table As DataTable)
-            chart.Series("Series1").XValueMember = "Name"
-            chart.Series("Series1").YValueMembers = "Number"
-            chart.DataSource = table
-            chart.DataBind()
-        End Sub
 
     End Class
 

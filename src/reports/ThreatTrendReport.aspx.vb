@@ -26,14 +26,10 @@ Namespace Global
             Chart3.DataSource = weeklyExploits : Chart3.DataBind()
             DataList2.DataSource = weeklyExploits : DataList2.DataBind()
             Dim dailyThreats As DataTable = helper.GetDailyDetections("MBAM")
-            For Each row As DataRow In dailyThreats.Rows
-                Chart2.Series("Series1").Points.AddXY(row("Name"), row("Number"))
-            Next
+            AppHelper.BindChart(Chart2, dailyThreats, "Name", "Number")
             DataList3.DataSource = dailyThreats : DataList3.DataBind()
             Dim dailyExploits As DataTable = helper.GetDailyDetections("MBAE")
-            For Each row As DataRow In dailyExploits.Rows
-                Chart4.Series("Series1").Points.AddXY(row("Name"), row("Number"))
-            Next
+            AppHelper.BindChart(Chart4, dailyExploits, "Name", "Number")
             DataList4.DataSource = dailyExploits : DataList4.DataBind()
             For Each chart As Chart In {Chart1, Chart2, Chart3, Chart4}
                 chart.Titles("Title2").Text = helper.Period()

@@ -52,9 +52,7 @@ Namespace Global
         ''' <summary>One section: the rows in the list, and as the chart's points (name, number) under the period.</summary>
         Private Shared Sub Show(ByVal chart As Chart, ByVal list As DataList, ByVal table As DataTable, ByVal name As String, ByVal period As String)
             list.DataSource = table : list.DataBind()
-            For Each row As DataRow In table.Rows
-                chart.Series("Series1").Points.AddXY(row(name), row("Number"))
-            Next
+            AppHelper.BindChart(chart, table, name, "Number")
             chart.Titles("Title2").Text = period
         End Sub
 
