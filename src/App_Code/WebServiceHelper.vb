@@ -162,7 +162,6 @@ Namespace Global
             Return table
         End Function
 
-
         ''' <summary>The clients by the whole days from their last signature update to the period's end: "0 days", "1-3 days", "4-7 days", "More than 7 days".</summary>
         Public Function GetSignatureAges() As DataTable
             Dim endTime As DateTime = PeriodEnd()
