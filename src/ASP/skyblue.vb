@@ -29,7 +29,7 @@ Namespace Global.ASP
         Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
             Get
                 ' Base folder for this theme's relative URLs; it must match the theme folder name.
-                Return "/App_Themes/skyblue/"
+                Return "~/App_Themes/skyblue/"
             End Get
         End Property
         
