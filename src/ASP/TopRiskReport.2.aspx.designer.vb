@@ -14,7 +14,7 @@ Partial Public Class reports_topriskreport_aspx
         __ctrl.BackColor = Global.System.Drawing.Color.Transparent
         __ctrl.BackGradientStyle = Global.System.Web.UI.DataVisualization.Charting.GradientStyle.TopBottom
         __ctrl.BackSecondaryColor = Global.System.Drawing.Color.Transparent
-        __ctrl.BorderColor = Global.System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        __ctrl.BorderColor = Global.System.Drawing.Color.FromArgb(64, 64, 64, 64)
         __ctrl.Name = "Area1"
         __ctrl.ShadowColor = Global.System.Drawing.Color.Transparent
 
@@ -68,7 +68,7 @@ Partial Public Class reports_topriskreport_aspx
         __ctrl.ID = "Chart4"
         __ctrl.BackColor = Global.System.Drawing.Color.LightSkyBlue
         __ctrl.BackGradientStyle = Global.System.Web.UI.DataVisualization.Charting.GradientStyle.TopBottom
-        __ctrl.BorderColor = Global.System.Drawing.Color.FromArgb(CType(CType(26, Byte), Integer), CType(CType(59, Byte), Integer), CType(CType(105, Byte), Integer))
+        __ctrl.BorderColor = Global.System.Drawing.Color.FromArgb(26, 59, 105)
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("BorderDashStyle", "Solid")
         __ctrl.BorderWidth = New Global.System.Web.UI.WebControls.Unit(2.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
         __ctrl.Height = New Global.System.Web.UI.WebControls.Unit(370.0R, Global.System.Web.UI.WebControls.UnitType.Pixel)

@@ -322,9 +322,9 @@ Partial Class reports_topriskreport_aspx
         Dim __ctrl As New System.Web.UI.DataVisualization.Charting.Title()
         __ctrl.Font = New System.Drawing.Font("Trebuchet MS", 14.25!, System.Drawing.FontStyle.Bold)
         ' RGB 26,59,105 is also used for the chart border, so title and frame share one colour.
-        __ctrl.ForeColor = System.Drawing.Color.FromArgb(CType(CType(26, Byte), Integer), CType(CType(59, Byte), Integer), CType(CType(105, Byte), Integer))
+        __ctrl.ForeColor = System.Drawing.Color.FromArgb(26, 59, 105)
         ' Alpha 32 of 255 gives a faint black shadow, offset 3px by the next line.
-        __ctrl.ShadowColor = System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        __ctrl.ShadowColor = System.Drawing.Color.FromArgb(32, 0, 0, 0)
         __ctrl.ShadowOffset = 3
 
         ' The resource class name "TopRiskReport.aspx" must match the global resource file name,
@@ -355,10 +355,10 @@ Partial Class reports_topriskreport_aspx
     Private Function __BuildControl__control367() As System.Web.UI.DataVisualization.Charting.Title
         Dim __ctrl As New System.Web.UI.DataVisualization.Charting.Title()
         __ctrl.Font = New System.Drawing.Font("Trebuchet MS", 12.0!, System.Drawing.FontStyle.Bold)
-        __ctrl.ForeColor = System.Drawing.Color.FromArgb(CType(CType(26, Byte), Integer), CType(CType(59, Byte), Integer), CType(CType(105, Byte), Integer))
+        __ctrl.ForeColor = System.Drawing.Color.FromArgb(26, 59, 105)
 
         __ctrl.Name = "Title2"
-        __ctrl.ShadowColor = System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        __ctrl.ShadowColor = System.Drawing.Color.FromArgb(32, 0, 0, 0)
         __ctrl.ShadowOffset = 3
 
         Dim __ctrl1 As System.Web.UI.DataVisualization.Charting.ElementPosition = Me.__BuildControl__control368()
@@ -410,14 +410,14 @@ Partial Class reports_topriskreport_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control372() As System.Web.UI.DataVisualization.Charting.Series
         Dim __ctrl As New System.Web.UI.DataVisualization.Charting.Series()
-        __ctrl.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        __ctrl.BorderColor = System.Drawing.Color.FromArgb(64, 64, 64, 64)
         ' This must match the chart area name "ChartArea1" set below, or the series has no area to
         ' draw in.
         __ctrl.ChartArea = "ChartArea1"
         __ctrl.ChartType = System.Web.UI.DataVisualization.Charting.SeriesChartType.Pie
         ' In FromArgb with four arguments the first is alpha. At 220 the fill is slightly
         ' translucent.
-        __ctrl.Color = System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(65, Byte), Integer), CType(CType(140, Byte), Integer), CType(CType(240, Byte), Integer))
+        __ctrl.Color = System.Drawing.Color.FromArgb(220, 65, 140, 240)
         ' Points are placed by their index rather than their X values, so every slice is drawn in
         ' order regardless of the X data.
         __ctrl.IsXValueIndexed = true
@@ -457,7 +457,7 @@ Partial Class reports_topriskreport_aspx
     Private Function __BuildControl__control377() As System.Web.UI.DataVisualization.Charting.Grid
         Dim __ctrl As New System.Web.UI.DataVisualization.Charting.Grid()
         ' The alpha of 64 keeps the grid lines at about a quarter opacity.
-        __ctrl.LineColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        __ctrl.LineColor = System.Drawing.Color.FromArgb(64, 64, 64, 64)
         Return __ctrl
     End Function
 
@@ -514,14 +514,14 @@ Partial Class reports_topriskreport_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control382() As System.Web.UI.DataVisualization.Charting.Grid
         Dim __ctrl As New System.Web.UI.DataVisualization.Charting.Grid()
-        __ctrl.LineColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        __ctrl.LineColor = System.Drawing.Color.FromArgb(64, 64, 64, 64)
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control380() As System.Web.UI.DataVisualization.Charting.Axis
         Dim __ctrl As New System.Web.UI.DataVisualization.Charting.Axis()
-        __ctrl.LineColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        __ctrl.LineColor = System.Drawing.Color.FromArgb(64, 64, 64, 64)
 
         Dim __ctrl1 As System.Web.UI.DataVisualization.Charting.LabelStyle = Me.__BuildControl__control381()
 
@@ -540,7 +540,7 @@ Partial Class reports_topriskreport_aspx
         __ctrl.BackColor = System.Drawing.Color.Transparent
         __ctrl.BackGradientStyle = System.Web.UI.DataVisualization.Charting.GradientStyle.TopBottom
         __ctrl.BackSecondaryColor = System.Drawing.Color.Transparent
-        __ctrl.BorderColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        __ctrl.BorderColor = System.Drawing.Color.FromArgb(64, 64, 64, 64)
         __ctrl.Name = "ChartArea1"
         __ctrl.ShadowColor = System.Drawing.Color.Transparent
 
@@ -585,7 +585,7 @@ Partial Class reports_topriskreport_aspx
         __ctrl.BackColor = System.Drawing.Color.LightSkyBlue
         ' Shades the LightSkyBlue background from top to bottom.
         __ctrl.BackGradientStyle = System.Web.UI.DataVisualization.Charting.GradientStyle.TopBottom
-        __ctrl.BorderColor = System.Drawing.Color.FromArgb(CType(CType(26, Byte), Integer), CType(CType(59, Byte), Integer), CType(CType(105, Byte), Integer))
+        __ctrl.BorderColor = System.Drawing.Color.FromArgb(26, 59, 105)
 
         ' BorderDashStyle is passed as a raw attribute string, so the value "Solid" must parse as
         ' a ChartDashStyle name.

@@ -905,8 +905,8 @@ Partial Public Class reports_topriskreport_aspx
 
         ctrl = New Global.System.Web.UI.DataVisualization.Charting.Title
         ctrl.Font = New Global.System.Drawing.Font("Trebuchet MS", 14.25!, Global.System.Drawing.FontStyle.Bold)
-        ctrl.ForeColor = Global.System.Drawing.Color.FromArgb(CType(CType(26, Byte), Integer), CType(CType(59, Byte), Integer), CType(CType(105, Byte), Integer))
-        ctrl.ShadowColor = Global.System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        ctrl.ForeColor = Global.System.Drawing.Color.FromArgb(26, 59, 105)
+        ctrl.ShadowColor = Global.System.Drawing.Color.FromArgb(32, 0, 0, 0)
         ctrl.ShadowOffset = 3
         ctrl.Text = Global.System.Convert.ToString(Me.GetGlobalResourceObject("TopRiskReport.aspx", "Chart3Title"), Global.System.Globalization.CultureInfo.CurrentCulture)
 
@@ -944,9 +944,9 @@ Partial Public Class reports_topriskreport_aspx
 
         ctrl = New Global.System.Web.UI.DataVisualization.Charting.Title
         ctrl.Font = New Global.System.Drawing.Font("Trebuchet MS", 12.0!, Global.System.Drawing.FontStyle.Bold)
-        ctrl.ForeColor = Global.System.Drawing.Color.FromArgb(CType(CType(26, Byte), Integer), CType(CType(59, Byte), Integer), CType(CType(105, Byte), Integer))
+        ctrl.ForeColor = Global.System.Drawing.Color.FromArgb(26, 59, 105)
         ctrl.Name = "Title2"
-        ctrl.ShadowColor = Global.System.Drawing.Color.FromArgb(CType(CType(32, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        ctrl.ShadowColor = Global.System.Drawing.Color.FromArgb(32, 0, 0, 0)
         ctrl.ShadowOffset = 3
 
         Dim __ctrl1 As Global.System.Web.UI.DataVisualization.Charting.ElementPosition
@@ -1028,10 +1028,10 @@ Partial Public Class reports_topriskreport_aspx
         Dim ctrl As Global.System.Web.UI.DataVisualization.Charting.Series
 
         ctrl = New Global.System.Web.UI.DataVisualization.Charting.Series
-        ctrl.BorderColor = Global.System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        ctrl.BorderColor = Global.System.Drawing.Color.FromArgb(64, 64, 64, 64)
         ctrl.ChartArea = "ChartArea1"
         ctrl.ChartType = Global.System.Web.UI.DataVisualization.Charting.SeriesChartType.Pie
-        ctrl.Color = Global.System.Drawing.Color.FromArgb(CType(CType(220, Byte), Integer), CType(CType(65, Byte), Integer), CType(CType(140, Byte), Integer), CType(CType(240, Byte), Integer))
+        ctrl.Color = Global.System.Drawing.Color.FromArgb(220, 65, 140, 240)
         ctrl.IsXValueIndexed = True
         ctrl.LabelBackColor = Global.System.Drawing.Color.Transparent
         ctrl.Legend = "Default"
@@ -1090,7 +1090,7 @@ Partial Public Class reports_topriskreport_aspx
         Dim ctrl As Global.System.Web.UI.DataVisualization.Charting.Grid
 
         ctrl = New Global.System.Web.UI.DataVisualization.Charting.Grid
-        ctrl.LineColor = Global.System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        ctrl.LineColor = Global.System.Drawing.Color.FromArgb(64, 64, 64, 64)
 
         Return ctrl
     End Function
@@ -1190,7 +1190,7 @@ Partial Public Class reports_topriskreport_aspx
         Dim ctrl As Global.System.Web.UI.DataVisualization.Charting.Grid
 
         ctrl = New Global.System.Web.UI.DataVisualization.Charting.Grid
-        ctrl.LineColor = Global.System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        ctrl.LineColor = Global.System.Drawing.Color.FromArgb(64, 64, 64, 64)
 
         Return ctrl
     End Function
@@ -1206,7 +1206,7 @@ Partial Public Class reports_topriskreport_aspx
         Dim ctrl As Global.System.Web.UI.DataVisualization.Charting.Axis
 
         ctrl = New Global.System.Web.UI.DataVisualization.Charting.Axis
-        ctrl.LineColor = Global.System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        ctrl.LineColor = Global.System.Drawing.Color.FromArgb(64, 64, 64, 64)
 
         Dim __ctrl1 As Global.System.Web.UI.DataVisualization.Charting.LabelStyle
 

@@ -99,8 +99,7 @@ Namespace Global.ASP
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub __BuildControl__control6(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
             
-            ' RGB(0,0,102); each part goes through Byte, so values above 255 would overflow.
-            __ctrl.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0,Byte),Integer), CType(CType(0,Byte),Integer), CType(CType(102,Byte),Integer))
+            __ctrl.ForeColor = System.Drawing.Color.FromArgb(0, 0, 102)
             
         End Sub
         
@@ -109,7 +108,7 @@ Namespace Global.ASP
             
             __ctrl.BackColor = System.Drawing.Color.White
             
-            __ctrl.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0,Byte),Integer), CType(CType(0,Byte),Integer), CType(CType(102,Byte),Integer))
+            __ctrl.ForeColor = System.Drawing.Color.FromArgb(0, 0, 102)
             
         End Sub
         
@@ -118,7 +117,7 @@ Namespace Global.ASP
             
             __ctrl.BackColor = System.Drawing.Color.White
             
-            __ctrl.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0,Byte),Integer), CType(CType(0,Byte),Integer), CType(CType(102,Byte),Integer))
+            __ctrl.ForeColor = System.Drawing.Color.FromArgb(0, 0, 102)
             
             ' Only the pager gets left alignment here; the grid's own left alignment places the
             ' table, not the cell text.
@@ -130,7 +129,7 @@ Namespace Global.ASP
         Private Sub __BuildControl__control9(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
             
             ' Selected rows use RGB(102,153,153) with bold white text.
-            __ctrl.BackColor = System.Drawing.Color.FromArgb(CType(CType(102,Byte),Integer), CType(CType(153,Byte),Integer), CType(CType(153,Byte),Integer))
+            __ctrl.BackColor = System.Drawing.Color.FromArgb(102, 153, 153)
             
             __ctrl.Font.Bold = true
             
@@ -143,7 +142,7 @@ Namespace Global.ASP
             
             ' The header uses RGB(0,102,153) with bold white text, so it differs from the
             ' selected-row color.
-            __ctrl.BackColor = System.Drawing.Color.FromArgb(CType(CType(0,Byte),Integer), CType(CType(102,Byte),Integer), CType(CType(153,Byte),Integer))
+            __ctrl.BackColor = System.Drawing.Color.FromArgb(0, 102, 153)
             
             __ctrl.Font.Bold = true
             
@@ -157,7 +156,7 @@ Namespace Global.ASP
             
             __ctrl.BackColor = System.Drawing.Color.White
             
-            __ctrl.BorderColor = System.Drawing.Color.FromArgb(CType(CType(204,Byte),Integer), CType(CType(204,Byte),Integer), CType(CType(204,Byte),Integer))
+            __ctrl.BorderColor = System.Drawing.Color.FromArgb(204, 204, 204)
             
             ' The color and 1-pixel width still stay set on the control even though the style is
             ' None.
