@@ -176,11 +176,7 @@ Partial Public Class reports_topriskreport_aspx
 
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableRow
 
-        Dim __ctrl1 As Global.System.Web.UI.HtmlControls.HtmlTableCellCollection
-
-        __ctrl1 = ctrl.Cells
-
-        Me.__BuildControl__control217(__ctrl1)
+        Me.__BuildControl__control217(ctrl.Cells)
 
         Return ctrl
     End Function
@@ -221,11 +217,7 @@ Partial Public Class reports_topriskreport_aspx
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 45px; font-size: 12px; font-family: Tahoma; border-collapse: collapse;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        text-align: center;")
         ctrl.BgColor = "#7ec9f9"
 
-        Dim __ctrl1 As Global.System.Web.UI.HtmlControls.HtmlTableRowCollection
-
-        __ctrl1 = ctrl.Rows
-
-        Me.__BuildControl__control215(__ctrl1)
+        Me.__BuildControl__control215(ctrl.Rows)
 
         Return ctrl
     End Function
@@ -709,11 +701,7 @@ Partial Public Class reports_topriskreport_aspx
 
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableRow
 
-        Dim __ctrl1 As Global.System.Web.UI.HtmlControls.HtmlTableCellCollection
-
-        __ctrl1 = ctrl.Cells
-
-        Me.__BuildControl__control236(__ctrl1)
+        Me.__BuildControl__control236(ctrl.Cells)
 
         Return ctrl
     End Function
@@ -753,11 +741,7 @@ Partial Public Class reports_topriskreport_aspx
         ctrl.Width = "860px"
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 40px;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        font-size: 12px; font-family: Tahoma; border-collapse: collapse; text-align: center;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        word-break: break-all; word-wrap: break-word;")
 
-        Dim __ctrl1 As Global.System.Web.UI.HtmlControls.HtmlTableRowCollection
-
-        __ctrl1 = ctrl.Rows
-
-        Me.__BuildControl__control234(__ctrl1)
+        Me.__BuildControl__control234(ctrl.Rows)
 
         Return ctrl
     End Function

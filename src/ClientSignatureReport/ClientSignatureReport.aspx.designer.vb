@@ -20,8 +20,7 @@ Public Class aspx
     Public Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
         Get
             If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Resources.ClientSignatureReport.aspx", GetType(aspx).Assembly)
-                resourceMan = temp
+                resourceMan = New Global.System.Resources.ResourceManager("Resources.ClientSignatureReport.aspx", GetType(aspx).Assembly)
             End If
             Return resourceMan
         End Get

@@ -20,8 +20,7 @@ Public Class aspx
     Public Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
         Get
             If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Resources.ServerSystemReport.aspx", GetType(aspx).Assembly)
-                resourceMan = temp
+                resourceMan = New Global.System.Resources.ResourceManager("Resources.ServerSystemReport.aspx", GetType(aspx).Assembly)
             End If
             Return resourceMan
         End Get
@@ -123,8 +122,7 @@ Public Class aspx
     Public Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
         Get
             If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Resources.PolicyDeploymentReport.aspx", GetType(aspx).Assembly)
-                resourceMan = temp
+                resourceMan = New Global.System.Resources.ResourceManager("Resources.PolicyDeploymentReport.aspx", GetType(aspx).Assembly)
             End If
             Return resourceMan
         End Get
@@ -238,8 +236,7 @@ Public Class aspx
     Public Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
         Get
             If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Resources.SummaryReport.aspx", GetType(aspx).Assembly)
-                resourceMan = temp
+                resourceMan = New Global.System.Resources.ResourceManager("Resources.SummaryReport.aspx", GetType(aspx).Assembly)
             End If
             Return resourceMan
         End Get
@@ -359,8 +356,7 @@ Public Class aspx
     Public Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
         Get
             If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Resources.ThreatTrendReport.aspx", GetType(aspx).Assembly)
-                resourceMan = temp
+                resourceMan = New Global.System.Resources.ResourceManager("Resources.ThreatTrendReport.aspx", GetType(aspx).Assembly)
             End If
             Return resourceMan
         End Get
@@ -450,8 +446,7 @@ Public Class aspx
     Public Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
         Get
             If Object.ReferenceEquals(resourceMan, Nothing) Then
-                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Resources.TopRiskReport.aspx", GetType(aspx).Assembly)
-                resourceMan = temp
+                resourceMan = New Global.System.Resources.ResourceManager("Resources.TopRiskReport.aspx", GetType(aspx).Assembly)
             End If
             Return resourceMan
         End Get
