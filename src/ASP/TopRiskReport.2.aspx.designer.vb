@@ -114,13 +114,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control101()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -153,13 +153,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control103()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -192,13 +192,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control105()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -231,13 +231,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control107()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -270,13 +270,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control109()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -309,13 +309,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control111()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -348,13 +348,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control113()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -387,13 +387,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control115()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -469,7 +469,7 @@ Partial Public Class reports_topriskreport_aspx
         __ctrl.ID = "TopThreatTable"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "reportTableTitle")
         __ctrl.Width = "860px"
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 45px; font-size: 12px; font-family: Tahoma; border-collapse: collapse;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        text-align: center;")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 45px; font-size: 12px; font-family: Tahoma; border-collapse: collapse;" & vbCrLf & "                        text-align: center;")
         __ctrl.BgColor = "#7ec9f9"
         Me.__BuildControl__control97(__ctrl.Rows)
 
@@ -483,13 +483,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                    "))
 
         Dim __ctrl1 As Global.System.Web.UI.HtmlControls.HtmlTable
         __ctrl1 = Me.__BuildControl__control96()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                "))
 
     End Sub
 
@@ -536,13 +536,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control122()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -587,13 +587,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control124()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -638,13 +638,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control126()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -689,13 +689,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control128()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -740,13 +740,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control130()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -791,13 +791,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control132()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -842,13 +842,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control134()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 
@@ -893,13 +893,13 @@ Partial Public Class reports_topriskreport_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor
         __parser = __ctrl
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control136()
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return __ctrl
 

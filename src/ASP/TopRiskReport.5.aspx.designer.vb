@@ -21,14 +21,14 @@ Partial Public Class reports_topriskreport_aspx
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 12%")
         Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
 
         __ctrl1 = Me.__BuildControl__control227
 
         parser.AddParsedSubObject(__ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return ctrl
     End Function
@@ -66,14 +66,14 @@ Partial Public Class reports_topriskreport_aspx
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 6%")
         Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
 
         __ctrl1 = Me.__BuildControl__control229
 
         parser.AddParsedSubObject(__ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return ctrl
     End Function
@@ -111,14 +111,14 @@ Partial Public Class reports_topriskreport_aspx
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 17%")
         Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
 
         __ctrl1 = Me.__BuildControl__control231
 
         parser.AddParsedSubObject(__ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return ctrl
     End Function
@@ -214,7 +214,7 @@ Partial Public Class reports_topriskreport_aspx
         ctrl.ID = "TopClientTable"
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "reportTableTitle")
         ctrl.Width = "860px"
-        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 45px; font-size: 12px; font-family: Tahoma; border-collapse: collapse;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        text-align: center;")
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 45px; font-size: 12px; font-family: Tahoma; border-collapse: collapse;" & vbCrLf & "                        text-align: center;")
         ctrl.BgColor = "#7ec9f9"
 
         Me.__BuildControl__control215(ctrl.Rows)
@@ -233,14 +233,14 @@ Partial Public Class reports_topriskreport_aspx
 
         Dim parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
 
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                    "))
 
         Dim __ctrl1 As Global.System.Web.UI.HtmlControls.HtmlTable
 
         __ctrl1 = Me.__BuildControl__control214
 
         parser.AddParsedSubObject(__ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                "))
 
     End Sub
 
@@ -374,28 +374,28 @@ Partial Public Class reports_topriskreport_aspx
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 18%;")
         Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
 
         __ctrl1 = Me.__BuildControl__control238
 
         parser.AddParsedSubObject(__ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <td style=""width: 17%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                <td style=""width: 17%;"">" & vbCrLf & "                                    "))
 
         Dim __ctrl2 As Global.System.Web.UI.WebControls.Label
 
         __ctrl2 = Me.__BuildControl__control239
 
         parser.AddParsedSubObject(__ctrl2)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <td style=""width: 15%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                                <td style=""width: 15%;"">" & vbCrLf & "                                    "))
 
         Dim __ctrl3 As Global.System.Web.UI.WebControls.Label
 
         __ctrl3 = Me.__BuildControl__control240
 
         parser.AddParsedSubObject(__ctrl3)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            "))
 
         Return ctrl
     End Function
@@ -452,14 +452,14 @@ Partial Public Class reports_topriskreport_aspx
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 15%;")
         Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
 
         __ctrl1 = Me.__BuildControl__control242
 
         parser.AddParsedSubObject(__ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return ctrl
     End Function
@@ -516,14 +516,14 @@ Partial Public Class reports_topriskreport_aspx
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 12%;")
         Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
 
         __ctrl1 = Me.__BuildControl__control244
 
         parser.AddParsedSubObject(__ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return ctrl
     End Function
@@ -580,14 +580,14 @@ Partial Public Class reports_topriskreport_aspx
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 6%;")
         Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
 
         __ctrl1 = Me.__BuildControl__control246
 
         parser.AddParsedSubObject(__ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return ctrl
     End Function
@@ -644,14 +644,14 @@ Partial Public Class reports_topriskreport_aspx
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 17%;")
         Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Label
 
         __ctrl1 = Me.__BuildControl__control248
 
         parser.AddParsedSubObject(__ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                            "))
 
         Return ctrl
     End Function
@@ -739,7 +739,7 @@ Partial Public Class reports_topriskreport_aspx
         ctrl.ID = "tab1"
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "reportTableTitlenoTop")
         ctrl.Width = "860px"
-        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 40px;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        font-size: 12px; font-family: Tahoma; border-collapse: collapse; text-align: center;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        word-break: break-all; word-wrap: break-word;")
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 40px;" & vbCrLf & "                        font-size: 12px; font-family: Tahoma; border-collapse: collapse; text-align: center;" & vbCrLf & "                        word-break: break-all; word-wrap: break-word;")
 
         Me.__BuildControl__control234(ctrl.Rows)
 
@@ -757,14 +757,14 @@ Partial Public Class reports_topriskreport_aspx
 
         Dim parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
 
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                    "))
 
         Dim __ctrl1 As Global.System.Web.UI.HtmlControls.HtmlTable
 
         __ctrl1 = Me.__BuildControl__control233
 
         parser.AddParsedSubObject(__ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                "))
 
     End Sub
 
@@ -858,21 +858,21 @@ Partial Public Class reports_topriskreport_aspx
 
         Dim parser As Global.System.Web.UI.IParserAccessor = CType(ctrl, Global.System.Web.UI.IParserAccessor)
 
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        <div style=""text-align: left"" align=""left"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        <div style=""text-align: left"" align=""left"">" & vbCrLf & "            "))
 
         Dim __ctrl1 As Global.System.Web.UI.DataVisualization.Charting.Chart
 
         __ctrl1 = Me.__BuildControlChart5
 
         parser.AddParsedSubObject(__ctrl1)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        <div style=""text-align: left"" align=""left"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "        </div>" & vbCrLf & "        <div style=""text-align: left"" align=""left"">" & vbCrLf & "            "))
 
         Dim __ctrl2 As Global.System.Web.UI.WebControls.DataList
 
         __ctrl2 = Me.__BuildControlDataList5
 
         parser.AddParsedSubObject(__ctrl2)
-        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "    "))
+        parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "            <br />" & vbCrLf & "            <br />" & vbCrLf & "        </div>" & vbCrLf & "    "))
 
         Return ctrl
     End Function
