@@ -94,21 +94,21 @@ Public Class reports_clientsignaturereport_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control8() As Legend
-        Dim legendItem As Legend = New Legend()
-        legendItem.BackColor = Color.Transparent
-        legendItem.Font = New Font("Trebuchet MS", 8.0F, FontStyle.Bold)
-        legendItem.IsEquallySpacedItems = True
-        legendItem.IsTextAutoFit = False
-        legendItem.Name = "Legend1"
-        legendItem.Alignment = StringAlignment.Center
-        legendItem.Docking = Docking.Bottom
-        Return legendItem
+        Dim legend As Legend = New Legend()
+        legend.BackColor = Color.Transparent
+        legend.Font = New Font("Trebuchet MS", 8.0F, FontStyle.Bold)
+        legend.IsEquallySpacedItems = True
+        legend.IsTextAutoFit = False
+        legend.Name = "Legend1"
+        legend.Alignment = StringAlignment.Center
+        legend.Docking = Docking.Bottom
+        Return legend
     End Function
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control7(ByVal __ctrl As LegendCollection)
-        Dim legendItem As Legend = __BuildControl__control8()
-        __ctrl.Add(legendItem)
+        Dim legend As Legend = __BuildControl__control8()
+        __ctrl.Add(legend)
     End Sub
 
     <DebuggerNonUserCode()>
@@ -374,21 +374,21 @@ Public Class reports_clientsignaturereport_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control34() As Legend
-        Dim legendItem As Legend = New Legend()
-        legendItem.BackColor = Color.Transparent
-        legendItem.Font = New Font("Trebuchet MS", 8.0F, FontStyle.Bold)
-        legendItem.IsEquallySpacedItems = True
-        legendItem.IsTextAutoFit = False
-        legendItem.Name = "Legend1"
-        legendItem.Alignment = StringAlignment.Center
-        legendItem.Docking = Docking.Bottom
-        Return legendItem
+        Dim legend As Legend = New Legend()
+        legend.BackColor = Color.Transparent
+        legend.Font = New Font("Trebuchet MS", 8.0F, FontStyle.Bold)
+        legend.IsEquallySpacedItems = True
+        legend.IsTextAutoFit = False
+        legend.Name = "Legend1"
+        legend.Alignment = StringAlignment.Center
+        legend.Docking = Docking.Bottom
+        Return legend
     End Function
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control33(ByVal __ctrl As LegendCollection)
-        Dim legendItem As Legend = __BuildControl__control34()
-        __ctrl.Add(legendItem)
+        Dim legend As Legend = __BuildControl__control34()
+        __ctrl.Add(legend)
     End Sub
 
     <DebuggerNonUserCode()>

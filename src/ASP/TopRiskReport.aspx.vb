@@ -96,27 +96,27 @@ Partial Public Class reports_topriskreport_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control4() As Legend
-        Dim legendItem As New Legend()
-        legendItem.BackColor = System.Drawing.Color.Transparent
-        legendItem.Font = New System.Drawing.Font("Trebuchet MS", 8.25F)
-        legendItem.IsTextAutoFit = False
+        Dim legend As New Legend()
+        legend.BackColor = System.Drawing.Color.Transparent
+        legend.Font = New System.Drawing.Font("Trebuchet MS", 8.25F)
+        legend.IsTextAutoFit = False
         ' This name must match the Legend property of Series1; renaming one without the other
         ' leaves the series tied to no existing legend.
-        legendItem.Name = "Default"
-        legendItem.Alignment = System.Drawing.StringAlignment.Center
-        legendItem.Docking = Docking.Bottom
-        legendItem.AutoFitMinFontSize = 5
-        legendItem.ItemColumnSpacing = 1
+        legend.Name = "Default"
+        legend.Alignment = System.Drawing.StringAlignment.Center
+        legend.Docking = Docking.Bottom
+        legend.AutoFitMinFontSize = 5
+        legend.ItemColumnSpacing = 1
         ' Caps the legend at 25 percent of the chart, which with a 370 pixel height is about 92
         ' pixels.
-        legendItem.MaximumAutoSize = 25.0F
-        Return legendItem
+        legend.MaximumAutoSize = 25.0F
+        Return legend
     End Function
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control3(ByVal __ctrl As LegendCollection)
-        Dim legendItem As Legend = __BuildControl__control4()
-        __ctrl.Add(legendItem)
+        Dim legend As Legend = __BuildControl__control4()
+        __ctrl.Add(legend)
     End Sub
 
     <DebuggerNonUserCode()>
