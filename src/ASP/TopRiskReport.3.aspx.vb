@@ -20,8 +20,8 @@ Partial Class reports_topriskreport_aspx
 
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
-        ' The three cells built here, together with the "width: 6%" and "width: 17%" cells below,
-        ' all sit in the same row of the tab3 table.
+        ' This cell, together with the "width: 6%" and "width: 17%" cells below, sits in the same
+        ' row of the tab3 table.
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 12%;")
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
         ' These whitespace literals only reproduce the markup's line breaks and indentation.
@@ -79,8 +79,7 @@ Partial Class reports_topriskreport_aspx
         target = CType(sender, System.Web.UI.WebControls.Label)
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.DataListItem)
 
-        ' A numeric count is formatted with the current culture, so group separators can differ
-        ' per user, e.g. 1,234 or 1.234.
+        ' A numeric count is formatted with the current culture.
         target.Text = Convert.ToString(Eval("Number"), System.Globalization.CultureInfo.CurrentCulture)
 
     End Sub
@@ -124,8 +123,8 @@ Partial Class reports_topriskreport_aspx
         target = CType(sender, System.Web.UI.WebControls.Label)
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.DataListItem)
 
-        ' The detection time is shown in the current culture's date and time pattern, so the same
-        ' value can render differently per request.
+        ' The detection time is formatted with the current culture; DataList3_ItemDataBound then
+        ' writes it as yyyy-MM-dd HH:mm:ss.
         target.Text = Convert.ToString(Eval("LastDetectionTime"), System.Globalization.CultureInfo.CurrentCulture)
 
     End Sub
@@ -587,8 +586,7 @@ Partial Class reports_topriskreport_aspx
         __ctrl.BackGradientStyle = System.Web.UI.DataVisualization.Charting.GradientStyle.TopBottom
         __ctrl.BorderColor = System.Drawing.Color.FromArgb(26, 59, 105)
 
-        ' BorderDashStyle is passed as a raw attribute string, so the value "Solid" must parse as
-        ' a ChartDashStyle name.
+        ' BorderDashStyle is no property of the chart, so it is passed on as a plain attribute.
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("BorderDashStyle", "Solid")
 
         __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(2.0R, System.Web.UI.WebControls.UnitType.Pixel)
@@ -772,8 +770,8 @@ Partial Class reports_topriskreport_aspx
         target = CType(sender, System.Web.UI.WebControls.Label)
         Container = CType(target.BindingContainer, System.Web.UI.WebControls.DataListItem)
 
-        ' Shows the user's name from the "Name" field of the bound row. A DBNull value shows as an
-        ' empty cell.
+        ' Shows the application's name from the "Name" field of the bound row. A DBNull value shows
+        ' as an empty cell.
         target.Text = Convert.ToString(Eval("Name"), System.Globalization.CultureInfo.CurrentCulture)
 
     End Sub

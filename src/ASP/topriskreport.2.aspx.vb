@@ -457,8 +457,7 @@ Partial Public Class reports_topriskreport_aspx
     Public Sub __DataBinding__control304(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim label As System.Web.UI.WebControls.Label = CType(sender, System.Web.UI.WebControls.Label)
         Dim item As System.Web.UI.WebControls.DataListItem = CType(label.BindingContainer, System.Web.UI.WebControls.DataListItem)
-        ' The count is formatted with the current request culture. Digit grouping can therefore
-        ' differ between users.
+        ' The count is formatted with the current request culture.
         label.Text = System.Convert.ToString(MyBase.Eval("Number"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
@@ -486,8 +485,8 @@ Partial Public Class reports_topriskreport_aspx
     Public Sub __DataBinding__control306(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim label As System.Web.UI.WebControls.Label = CType(sender, System.Web.UI.WebControls.Label)
         Dim item As System.Web.UI.WebControls.DataListItem = CType(label.BindingContainer, System.Web.UI.WebControls.DataListItem)
-        ' The DateTime is formatted with the current request culture. The same detection time
-        ' shows in a different date and time order for users with different languages.
+        ' The DateTime is formatted with the current request culture; DataList3_ItemDataBound then
+        ' writes it as yyyy-MM-dd HH:mm:ss.
         label.Text = System.Convert.ToString(MyBase.Eval("LastDetectionTime"), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
