@@ -1,5 +1,3 @@
-Imports System.Text.RegularExpressions
-
 <Collection("Site")>
 Public Class ThreatTrendReportTests
 

@@ -13,8 +13,8 @@ Public Class TopRiskReportTests
 
     ''' <summary>The rows of a list as the page shows them: each item's label texts, joined with "|".</summary>
     Private Shared Function ListRows(ByVal html As String, ByVal list As String) As String()
-        Return Text.RegularExpressions.Regex.Matches(html, "<table id=""ctl00_ContentReportView_" & list & "_ctl\d+_tab\d(_\d+)?""(.*?)</table>", Text.RegularExpressions.RegexOptions.Singleline) _
-            .Select(Function(item) String.Join("|", Text.RegularExpressions.Regex.Matches(item.Groups(2).Value, "<span[^>]*>(.*?)</span>").Select(Function(label) label.Groups(1).Value))).ToArray()
+        Return Regex.Matches(html, "<table id=""ctl00_ContentReportView_" & list & "_ctl\d+_tab\d(_\d+)?""(.*?)</table>", RegexOptions.Singleline) _
+            .Select(Function(item) String.Join("|", Regex.Matches(item.Groups(2).Value, "<span[^>]*>(.*?)</span>").Select(Function(label) label.Groups(1).Value))).ToArray()
     End Function
 
     ''' <summary>Checks a list's rows, and that its chart has the same rows as points (name and the field number) under the period.</summary>
