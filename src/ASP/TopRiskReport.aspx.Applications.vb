@@ -23,7 +23,7 @@ Partial Class reports_topriskreport_aspx
         ' This cell, together with the "width: 6%" and "width: 17%" cells below, sits in the same
         ' row of the tab3 table.
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 12%;")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         ' These whitespace literals only reproduce the markup's line breaks and indentation.
         ' Dropping them changes the rendered HTML whitespace, not the layout.
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
@@ -91,7 +91,7 @@ Partial Class reports_topriskreport_aspx
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 6%;")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control361()
@@ -136,7 +136,7 @@ Partial Class reports_topriskreport_aspx
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 17%;")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control363()
@@ -229,7 +229,7 @@ Partial Class reports_topriskreport_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control345(ByVal __ctrl As System.Web.UI.Control)
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    "))
 
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlTable = Me.__BuildControl__control346()
@@ -297,7 +297,7 @@ Partial Class reports_topriskreport_aspx
 
         __ctrl.ID = "top10usersexploits"
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "        <div style=""text-align: left"" align=""left"">" & vbCrLf & "            "))
 
         ' The chart comes before the DataList so it renders above the table.
@@ -639,7 +639,7 @@ Partial Class reports_topriskreport_aspx
         ' With 80% here and 20% for the count, the header row fills the full table width. The item
         ' row uses the same split so the columns line up.
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 80%;")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control389()
@@ -671,7 +671,7 @@ Partial Class reports_topriskreport_aspx
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20%")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control391()
@@ -740,7 +740,7 @@ Partial Class reports_topriskreport_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control383(ByVal __ctrl As System.Web.UI.Control)
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    "))
 
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlTable = Me.__BuildControl__control384()
@@ -784,7 +784,7 @@ Partial Class reports_topriskreport_aspx
 
         ' 80% matches the header's name column, so item cells align under the header.
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 80%;")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control398()
@@ -827,7 +827,7 @@ Partial Class reports_topriskreport_aspx
         __ctrl = New System.Web.UI.HtmlControls.HtmlTableCell("td")
 
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20%;")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control400()
